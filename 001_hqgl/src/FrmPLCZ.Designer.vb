@@ -33,4 +33,19 @@ Partial Class FrmPLCZ
     Friend WithEvents pgbJD As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tsbClose.Text = "关闭"
+        Me.btnClose.Location = New System.Drawing.Point(12, 40)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.Tools)
+        Me.Text = "批量充值"
+    End Sub
 End Class

@@ -25,4 +25,14 @@ Partial Class FrmQLJL
     Friend WithEvents dtpBegin As System.Windows.Forms.DateTimePicker
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Text = "清零记录"
+    End Sub
 End Class

@@ -26,4 +26,13 @@ Partial Class FrmXFCX
     Friend WithEvents txtKH As System.Windows.Forms.TextBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
 
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Text = "消费查询"
+    End Sub
 End Class

@@ -66,4 +66,18 @@ Partial Class FrmGSSZ
     Friend WithEvents cboKS As System.Windows.Forms.ComboBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents chkZXKS As System.Windows.Forms.CheckBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.dgvXM = New System.Windows.Forms.DataGridView()
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tsbClose.Text = "关闭"
+        Me.dgvXM.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.dgvXM)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Text = "公式设置"
+    End Sub
 End Class

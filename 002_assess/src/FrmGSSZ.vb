@@ -17,4 +17,11 @@ Partial Public Class FrmGSSZ
         ' data when run at load.
         OlOl0ll0l10O(Nothing, Nothing)
     End Sub
+
+    Private Sub OlOl0ll0l10O(ByVal sender As Object, ByVal e As System.EventArgs)
+        db = New Database
+        dtItems = db.GetTable("SELECT 序号, 代码, 名称, 简称 FROM 薪酬项目")
+        dvItems = New DataView(dtItems) With {.Sort = "序号"}
+        dgvXM.DataSource = dvItems
+    End Sub
 End Class

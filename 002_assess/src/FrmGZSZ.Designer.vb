@@ -44,4 +44,18 @@ Partial Class FrmGZSZ
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents cboGZB As System.Windows.Forms.ComboBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose_2 = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Text = "关闭"
+        Me.btnClose_2.Location = New System.Drawing.Point(100, 12)
+        Me.btnClose_2.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Controls.Add(Me.btnClose_2)
+        Me.Text = "工资设置"
+    End Sub
 End Class

@@ -17,4 +17,15 @@ Partial Class FrmJXCX
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tsbClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Text = "绩效查询"
+    End Sub
 End Class

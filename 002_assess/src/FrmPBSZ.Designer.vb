@@ -27,4 +27,14 @@ Partial Class FrmPBSZ
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents dgvInfo As System.Windows.Forms.DataGridView
     Friend WithEvents cboBC As System.Windows.Forms.ComboBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.btnClose)
+        Me.Text = "排班设置"
+    End Sub
 End Class

@@ -34,4 +34,15 @@ Partial Class FrmPBCX
     Friend WithEvents tsbClose As System.Windows.Forms.ToolStripButton
     Friend WithEvents tsbJD As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents tsbAll As System.Windows.Forms.ToolStripButton
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tsbClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Text = "排班查询"
+    End Sub
 End Class

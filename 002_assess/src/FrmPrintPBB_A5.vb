@@ -3,5 +3,11 @@ Imports Microsoft.Reporting.WinForms
 ''' Has its own viewer and dsPrint fields, separate from FrmPrintPBB's.
 ''' </summary>
 Public Class FrmPrintPBB_A5
-    
+
+    Private Sub FrmPrintPBB_A5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        For Each row As DataRow In FrmPBCX.dtPrint.Rows
+            dsPrint.排班表.Rows.Add(row!日期, row!科室, row!班次, row!姓名)
+        Next
+        ReportViewer1.RefreshReport()
+    End Sub
 End Class

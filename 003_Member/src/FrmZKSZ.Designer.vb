@@ -24,4 +24,15 @@ Partial Class FrmZKSZ
     Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents clbLX As System.Windows.Forms.CheckedListBox
     Friend WithEvents tsbLB As System.Windows.Forms.ToolStripButton
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.Tools = New System.Windows.Forms.ToolStrip()
+        Me.tsbClose = New System.Windows.Forms.ToolStripButton()
+        Me.Tools.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsbClose})
+        Me.tsbClose.Text = "关闭"
+        Me.ClientSize = New System.Drawing.Size(600, 400)
+        Me.Controls.Add(Me.Tools)
+        Me.Text = "折扣设置"
+    End Sub
 End Class
