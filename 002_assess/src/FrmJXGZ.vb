@@ -24,11 +24,7 @@ Public Class FrmJXGZ
     Dim DTJX As DataTable
 
 
-    ''' <summary>
-    ''' The Handles clause wires this to the toolbar Close button, not a menu item; renaming the
-    ''' method changes nothing.
-    ''' </summary>
-    Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 End Class

@@ -17,7 +17,7 @@ Public Class FrmPBCX
     'STEP 1. Declare the print variable  
     Private m_streams As IList(Of IO.Stream)
 
-    Private Sub mnuClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
+    Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
         Me.Close()
     End Sub
 
