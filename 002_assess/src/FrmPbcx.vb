@@ -14,7 +14,7 @@ Public Class FrmPBCX
     Dim drPBList As DataRow
     Private intCurrentRecord As Integer
     Private CurrentPageIndex As Integer
-    'STEP 1. Declare the print variable  
+    'Declare the print variable
     Private m_streams As IList(Of IO.Stream)
 
     Private Sub tsbClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbClose.Click
