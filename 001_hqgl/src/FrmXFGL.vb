@@ -9,16 +9,16 @@ Public Class FrmXFGL
     End Sub
 
     ''' <summary>
-    ''' Save does nothing but call test, so any saving behaviour lives there.
+    ''' Save does nothing but call SaveConsumption, so any saving behaviour lives there.
     ''' </summary>
     Private Sub tsbSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbSave.Click
-        test()
+        SaveConsumption()
     End Sub
 
     ''' <summary>
     ''' 保存消费：先扣补助账户，不足部分再扣个人账户，并记一条消费记录。
     ''' </summary>
-    Private Sub test()
+    Private Sub SaveConsumption()
         Dim kh As String = txtHYKH.Text.Trim()
         Dim je As Decimal
         If kh = "" Then
