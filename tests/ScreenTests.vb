@@ -31,7 +31,7 @@ Public Class ScreenTests
         AssertCloses(Of FrmXFCX)(Sub(f) f.btnClose.PerformClick())
         AssertCloses(Of FrmXFGL)(Sub(f) f.tsbClose.PerformClick())
         AssertCloses(Of FrmGSSZ)(Sub(f) f.tsbClose.PerformClick())
-        AssertCloses(Of FrmGZCX)(Sub(f) f.btnClose_2.PerformClick())
+        AssertCloses(Of FrmGZCX)(Sub(f) f.btnClose.PerformClick())
         AssertCloses(Of FrmGZSZ)(Sub(f) f.btnClose.PerformClick())
         AssertCloses(Of FrmGZSZ)(Sub(f) f.btnClose_2.PerformClick())
         AssertCloses(Of FrmJXCX)(Sub(f) f.tsbClose.PerformClick())

@@ -27,15 +27,15 @@ Partial Class FrmGZCX
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents cboGZB As System.Windows.Forms.ComboBox
-    Friend WithEvents btnClose_2 As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.btnClose_2 = New System.Windows.Forms.Button()
-        Me.btnClose_2.Location = New System.Drawing.Point(12, 12)
-        Me.btnClose_2.Text = "关闭"
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.btnClose.Location = New System.Drawing.Point(12, 12)
+        Me.btnClose.Text = "关闭"
         Me.ClientSize = New System.Drawing.Size(600, 400)
-        Me.Controls.Add(Me.btnClose_2)
+        Me.Controls.Add(Me.btnClose)
         Me.Text = "工资查询"
     End Sub
 End Class

@@ -7,7 +7,7 @@ Partial Public Class FrmGZCX
     ''' <summary>
     ''' Close raises the usual FormClosing and FormClosed events before the form goes away.
     ''' </summary>
-    Private Sub btnClose_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose_2.Click
+    Private Sub btnClose_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Close()
     End Sub
 End Class
